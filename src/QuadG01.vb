@@ -25,7 +25,7 @@ Public Class QuadG01
     Private Sub Aufgabe1_Click(sender As System.Object, e As System.EventArgs) Handles Aufgabe1.Click
         ' Replaces the short designer text with the full task. Trailing spaces widen the
         ' auto-sized label.
-        Text1.Text = ("x² = 169     " & ChrW(&H82))
+        Text1.Text = ("x² = 169      ")
         Aufgabe1.Enabled = False
         Loesung1.Visible = True
         Loesung1.Focus()
